@@ -1,0 +1,3 @@
+Public Class News
+
+End Class
