@@ -19,7 +19,7 @@ Public Class hauptseite
             browser.Navigate(Application.StartupPath & "\hallo.html")
         Next
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub hauptseite_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The page is read from the executable's folder, the same file the added tabs open.
         WebBrowser1.Navigate(Application.StartupPath & "\hallo.html")
     End Sub
